@@ -57,8 +57,6 @@ Partial Class Form1
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.Add(Me.WebBrowser5)
-        Me.TabPage1.Controls.Add(Me.WebBrowser4)
         Me.TabPage1.Controls.Add(Me.WebBrowser2)
         Me.TabPage1.Location = New System.Drawing.Point(4, 21)
         Me.TabPage1.Name = "TabPage1"
@@ -122,6 +120,7 @@ Partial Class Form1
         '
         'TabPage4
         '
+        Me.TabPage4.Controls.Add(Me.WebBrowser4)
         Me.TabPage4.Location = New System.Drawing.Point(4, 21)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Size = New System.Drawing.Size(787, 531)
@@ -141,6 +140,7 @@ Partial Class Form1
         '
         'TabPage5
         '
+        Me.TabPage5.Controls.Add(Me.WebBrowser5)
         Me.TabPage5.Location = New System.Drawing.Point(4, 21)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Size = New System.Drawing.Size(787, 531)

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class Form1Tests
     <Fact>
     Public Sub StartShowsForm1WithItsIconsAndEndsWhenItCloses()
@@ -26,6 +23,17 @@ Public Class Form1Tests
         Assert.Equal(Saved(icon), Saved(shown.Icon))
         Assert.Equal(Saved(icon), Saved(shown.NotifyIcon1.Icon))
         Assert.Equal("通報マネージャ起動中", shown.NotifyIcon1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EachTabPageHoldsOnlyItsOwnBrowser()
+        Using form As New Form1()
+            Dim pages As TabPage() = {form.TabPage1, form.TabPage2, form.TabPage3, form.TabPage4, form.TabPage5}
+            Dim browsers As WebBrowser() = {form.WebBrowser2, form.WebBrowser1, form.WebBrowser3, form.WebBrowser4, form.WebBrowser5}
+            For i As Integer = 0 To pages.Length - 1
+                Assert.Equal(New Control() {browsers(i)}, pages(i).Controls.Cast(Of Control)())
+            Next
+        End Using
     End Sub
 
     Private Shared Function Saved(ByVal icon As System.Drawing.Icon) As Byte()
